@@ -42,6 +42,42 @@ Partial Public Class Form8
         If TabControl1.SelectedIndex = 3 And proverka = False Then MsgBox("Пожалуйста заполните все параметры") : TabControl1.SelectedIndex = 0
     End Sub
 
+    Private Sub ProverkaZapolnenia()
+        proverka = IsNumeric(TextBox1.Text) And IsNumeric(TextBox2.Text) And IsNumeric(TextBox3.Text) And IsNumeric(TextBox4.Text) And TextBox5.Text <> "" And ComboBox1.Text <> "" And ComboBox5.Text <> "" And Not ListView1.FocusedItem Is Nothing
+    End Sub
+
+    Private Sub RAC4ET()
+        H = TextBox1.Text
+        W = TextBox2.Text
+        D = TextBox3.Text
+        ' Эффективная поверхность оболочки по МЭК 60890, м2, для способа установки из ListView1
+        Dim Hm As Double = H / 1000, Wm As Double = W / 1000, Dm As Double = D / 1000
+        If ListView1.FocusedItem.Index = 0 Then S = 1.8 * Hm * (Wm + Dm) + 1.4 * Wm * Dm
+        If ListView1.FocusedItem.Index = 1 Then S = 1.4 * Wm * (Hm + Dm) + 1.8 * Dm * Hm
+        If ListView1.FocusedItem.Index = 2 Then S = 1.4 * Dm * (Hm + Wm) + 1.8 * Wm * Hm
+        If ListView1.FocusedItem.Index = 3 Then S = 1.4 * Hm * (Wm + Dm) + 1.4 * Wm * Dm
+        If ListView1.FocusedItem.Index = 4 Then S = 1.8 * Wm * Hm + 1.4 * Wm * Dm + Dm * Hm
+        If ListView1.FocusedItem.Index = 5 Then S = 1.4 * Wm * (Hm + Dm) + Dm * Hm
+        If ListView1.FocusedItem.Index = 6 Then S = 1.4 * Wm * Hm + 0.7 * Wm * Dm + Dm * Hm
+        ' TB - окружающая среда, TO - внутри оболочки
+        TBmax = TrackBar1.Value
+        TBmin = TrackBar3.Value
+        TOmin = TrackBar4.Value
+        TOmax = TrackBar5.Value
+        dT = TOmax - TBmax
+        dTmin = TOmin - TBmin
+        dTkond = TBmax - TOmax
+        Wq = TextBox4.Text
+        Wo = k * S * dT
+        If ComboBox5.Text = "0–100" Then f = 3.1
+        If ComboBox5.Text = "100–250" Then f = 3.2
+        If ComboBox5.Text = "250–500" Then f = 3.3
+        If ComboBox5.Text = "500–750" Then f = 3.4
+        If ComboBox5.Text = "750–1000" Then f = 3.5
+        V = 0
+        If dT > 0 Then VventC4utatb()
+    End Sub
+
 
     Private Sub CheckBox7_CheckedChanged_1(sender As Object, e As EventArgs) Handles CheckBox7.CheckedChanged
         ' V is recomputed before any test below, so the limits use the current inputs.
@@ -328,5 +364,54 @@ Partial Public Class Form8
 
     End Sub
 
+
+    Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
+        DobavitbListOt4eta()
+        If CheckBox4.Checked = True Then PictureBox30.Visible = True : PictureBox30.BringToFront() : TabControl1.TabPages.Insert(4, TabPage6)
+        If CheckBox4.Checked = False Then PictureBox30.Visible = False : TabControl1.TabPages.Remove(TabPage6)
+        If CheckBox4.Checked = True Then CheckBox5.Checked = False : CheckBox5.Enabled = False
+        If CheckBox4.Checked = False And CheckBox6.Checked = False Then CheckBox5.Enabled = True
+    End Sub
+
+    Private Sub CheckBox3_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox3.CheckedChanged
+        DobavitbListOt4eta()
+    End Sub
+
+    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox7.SelectedIndexChanged
+        ViborKartinkiGigrostat()
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Коэффициент теплопередачи материала оболочки, Вт/(м2 К)
+        If ComboBox1.Text = "Окрашенная сталь" Then k = 5.5
+        If ComboBox1.Text = "Нержавеющая сталь" Then k = 4.5
+        If ComboBox1.Text = "Алюминий" Then k = 12
+        If ComboBox1.Text = "Пластик" Then k = 3.5
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged, RadioButton4.CheckedChanged, GroupBox2.Enter
+        For Each vid In {RadioButton1, RadioButton2, RadioButton3, RadioButton4}
+            If vid.Checked Then oboryd = vid.Text
+        Next
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click, PictureBox9.Click, PictureBox10.Click, PictureBox11.Click
+        If sender Is PictureBox8 Then RadioButton1.Checked = True
+        If sender Is PictureBox9 Then RadioButton2.Checked = True
+        If sender Is PictureBox10 Then RadioButton3.Checked = True
+        If sender Is PictureBox11 Then RadioButton4.Checked = True
+    End Sub
+
+    Private Sub PictureBox12_Click(sender As Object, e As EventArgs) Handles PictureBox12.Click
+        TextBox4.Focus()
+    End Sub
+
+    Private Sub TrackBar1_ValueChanged(sender As Object, e As EventArgs) Handles TrackBar1.ValueChanged, TrackBar2.ValueChanged, TrackBar3.ValueChanged, TrackBar4.ValueChanged, TrackBar5.ValueChanged
+        Label5.Text = TrackBar1.Value
+        Label22.Text = TrackBar2.Value
+        Label6.Text = TrackBar3.Value
+        Label23.Text = TrackBar4.Value
+        Label24.Text = TrackBar5.Value
+    End Sub
 
 End Class

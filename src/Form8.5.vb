@@ -47,7 +47,7 @@ Partial Public Class Form8
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub PictureBox31_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox31_Click(sender As Object, e As EventArgs) Handles PictureBox31.Click
         ExportExcel()
     End Sub
 
@@ -129,15 +129,15 @@ Partial Public Class Form8
         End Try
     End Sub
 
-    Private Sub PictureBox59_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox59_Click(sender As Object, e As EventArgs) Handles PictureBox59.Click
         WordExport()
     End Sub
 
-    Private Sub PictureBox60_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox60_Click(sender As Object, e As EventArgs) Handles PictureBox60.Click
         PDFExport()
     End Sub
 
-    Private Sub РедакторБДToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub РедакторБДToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles РедакторБДToolStripMenuItem.Click
         ' Opens the workbook with whatever program Windows associates with .xls files.
         Process.Start(Application.StartupPath & "\BAZA1a1.xls")
     End Sub
@@ -162,15 +162,15 @@ Partial Public Class Form8
         Form7.Show()
     End Sub
 
-    Private Sub ExcelToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExcelToolStripMenuItem.Click
         ExportExcel()
     End Sub
 
-    Private Sub WordToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WordToolStripMenuItem.Click
         WordExport()
     End Sub
 
-    Private Sub PdfToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PdfToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PdfToolStripMenuItem.Click
         PDFExport()
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class Form8
     ''' <summary>
     ''' Any other text leaves the current configuration unchanged.
     ''' </summary>
-    Private Sub ComboBox3_SelectedIndexChanged_1(sender As Object, e As EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "IP34 (indoor)" Then
             KondBHYTPU()
         End If

@@ -205,7 +205,7 @@ Partial Public Class Form8
     Public Wq As Integer
     Dim Wo As Integer
     Dim Pc As Integer
-    Dim f As Integer
+    Dim f As Double
     Dim V As Integer
     Dim Ph1 As Integer
     ''' <summary>

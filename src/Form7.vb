@@ -1,0 +1,2 @@
+Public Class Form7
+End Class
