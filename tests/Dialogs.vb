@@ -34,6 +34,11 @@ Module Dialogs
         Next
     End Function
 
+    ' A mouse click on a control that has no PerformClick, such as a picture.
+    Sub Click(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     ' The program's default form instances (My.Forms), dropped after each test so the next starts afresh.
     Function Forms() As Global.tbalance.My.MyProject.MyForms
         Return Global.tbalance.My.MyProject.Forms
