@@ -59,7 +59,6 @@ Partial Public Class Form8
         If ListView1.FocusedItem.Index = 4 Then S = 1.8 * Wm * Hm + 1.4 * Wm * Dm + Dm * Hm
         If ListView1.FocusedItem.Index = 5 Then S = 1.4 * Wm * (Hm + Dm) + Dm * Hm
         If ListView1.FocusedItem.Index = 6 Then S = 1.4 * Wm * Hm + 0.7 * Wm * Dm + Dm * Hm
-        ' TB - окружающая среда, TO - внутри оболочки
         TBmax = TrackBar1.Value
         TBmin = TrackBar3.Value
         TOmin = TrackBar4.Value

@@ -185,10 +185,10 @@ Partial Public Class Form8
     ''' <summary>
     ''' Whole degrees only, so a fractional input is rounded when it is assigned here.
     ''' </summary>
-    Dim TBmax As Integer 'Tb max Внутреняя при лето
-    Dim TBmin As Integer 'Tb min Внутреняя при лето
-    Dim TOmax As Integer 'Tо max наружная при лето
-    Dim TOmin As Integer 'Tо min наружная при лето
+    Dim TBmax As Integer 'Tb max окружающей среды
+    Dim TBmin As Integer 'Tb min окружающей среды
+    Dim TOmax As Integer 'Tо max внутри оболочки
+    Dim TOmin As Integer 'Tо min внутри оболочки
     Dim Tp As Integer 'Температура подаваемого потока из вне
     ''' <summary>
     ''' Integer is signed, so a negative value means the outside is warmer than the inside.
