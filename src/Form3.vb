@@ -28,32 +28,32 @@ Public Class Form3
                 ' side fan band.
                 v = CInt(w * f / t)
 
-                ' Both bounds are strict, so a v of 0 or below, or one exactly on a limit such as
-                ' 12 or 45, matches no branch and leaves the previous text in place.
-                If v > 0 And v < 12 Then
+                ' Each band takes its upper limit, so the bands meet end to end; a v of 0 or below
+                ' matches no branch and leaves the previous text in place.
+                If v > 0 And v <= 12 Then
                     RichTextBox1.Text = "R5KV08230 - Вентилятор c решёткой и фильтром, 12/15  м3/час, 230В" & vbNewLine & "R5KF08 - Вентиляционная решётка с фильтром, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
-                If v > 12 And v < 45 Then
+                If v > 12 And v <= 45 Then
                     RichTextBox1.Text = "R5KV12230 - Вентилятор c решёткой и фильтром, 45/50  м3/час, 230В" & vbNewLine & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
-                If v > 45 And v < 200 Then
+                If v > 45 And v <= 200 Then
                     RichTextBox1.Text = "R5KVL15230 - Вентилятор c решёткой и фильтром, 200/220  м3/час, 230В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
 
-                If v > 200 And v < 230 Then
+                If v > 200 And v <= 230 Then
                     RichTextBox1.Text = "R5KV15230 - Вентилятор c решёткой и фильтром, 230/270  м3/час, 230В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
 
-                If v > 230 And v < 520 Then
+                If v > 230 And v <= 520 Then
                     RichTextBox1.Text = "R5KV20230 - Вентилятор c решёткой и фильтром, 520/580  м3/час, 230В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
 
-                If v > 520 And v < 710 Then
+                If v > 520 And v <= 710 Then
                     RichTextBox1.Text = "R5KVL20230 - Вентилятор c решёткой и фильтром, 710/800  м3/час, 230В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
                 End If
 
@@ -61,7 +61,7 @@ Public Class Form3
                 ' Above 710 only the ceiling fan is offered here. The form switches to the
                 ' top-mounting picture and sets ComboBox1 to "сверху" so the inputs agree with the
                 ' recommendation.
-                If v > 710 And v < 1500 Then
+                If v > 710 And v <= 1500 Then
                     PictureBox2.Visible = False
                     PictureBox1.Visible = True
                     ComboBox1.Text = "сверху"
@@ -77,13 +77,14 @@ Public Class Form3
 
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Try
 
         w = Form1.TextBox7.Text
         a1 = ComboBox1.Text
         a2 = ComboBox5.Text
         a3 = ComboBox2.Text
-        ' CInt throws on text that is not a number, and this handler has no Try. A typed 0 makes
-        ' the Double quotient infinite, and CInt on that throws OverflowException.
+        ' CInt throws on text that is not a number, and a typed 0 makes the Double quotient
+        ' infinite, so CInt below throws OverflowException; the Catch asks for the parameters.
         a4 = CInt(ComboBox4.Text)
         t = a4
 
@@ -140,6 +141,9 @@ Public Class Form3
         ' design. None of the lines above handles that combination.
         If a1 = "сверху" And ComboBox3.Text = "ЭМС" Then MsgBox("Для потолочных вентиляторов не предусмотрено ЭМС исполнение")
 
+        Catch ex As Exception
+            MsgBox("Пожалуйста заполните все необходимые параметры")
+        End Try
     End Sub
 
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As EventArgs)
@@ -159,27 +163,27 @@ Public Class Form3
         ' routines do the reverse. Clicking either picture opens Form6.
         PictureBox2.Visible = True
         PictureBox1.Visible = False
-        If v > 0 And v < 12 Then
+        If v > 0 And v <= 12 Then
             RichTextBox1.Text = "R5KV08230 - Вентилятор c решёткой и фильтром, 12/15  м3/час, 230В" & vbNewLine & "R5KF08 - Вентиляционная решётка с фильтром, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 12 And v < 45 Then
+        If v > 12 And v <= 45 Then
             RichTextBox1.Text = "R5KV12230 - Вентилятор c решёткой и фильтром, 45/50  м3/час, 230В" & vbNewLine & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 45 And v < 200 Then
+        If v > 45 And v <= 200 Then
             RichTextBox1.Text = "R5KVL15230 - Вентилятор c решёткой и фильтром, 200/220  м3/час, 230В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 200 And v < 230 Then
+        If v > 200 And v <= 230 Then
             RichTextBox1.Text = "R5KV15230 - Вентилятор c решёткой и фильтром, 230/270  м3/час, 230В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 230 And v < 520 Then
+        If v > 230 And v <= 520 Then
             RichTextBox1.Text = "R5KV20230 - Вентилятор c решёткой и фильтром, 520/580  м3/час, 230В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 520 And v < 710 Then
+        If v > 520 And v <= 710 Then
             RichTextBox1.Text = "R5KVL20230 - Вентилятор c решёткой и фильтром, 710/800  м3/час, 230В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -193,12 +197,12 @@ Public Class Form3
     Private Sub MOE2()
         PictureBox2.Visible = False
         PictureBox1.Visible = True
-        If v > 0 And v < 420 Then
+        If v > 0 And v <= 420 Then
             RichTextBox1.Text = "R5KTEV230 - Потолочный фильтрующий вентилятор, 420/460 м3/час, 230 В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
 
         End If
 
-        If v > 420 And v < 1500 Then
+        If v > 420 And v <= 1500 Then
             RichTextBox1.Text = "R5RTF1500A - Потолочный вентилятор, 1500 м3/час, 230 В, IP44" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -211,7 +215,7 @@ Public Class Form3
     Private Sub MOE3()
         PictureBox2.Visible = False
         PictureBox1.Visible = True
-        If v > 0 And v < 460 Then
+        If v > 0 And v <= 460 Then
             RichTextBox1.Text = "R5KTEV115 - Потолочный фильтрующий вентилятор, 420/460 м3/час, 115 В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
         If v > 460 Then
@@ -227,23 +231,23 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 15 Then
+        If v > 0 And v <= 15 Then
             RichTextBox1.Text = "R5KV08115 - Вентилятор c решёткой и фильтром, 12/15  м3/час, 115В" & vbNewLine & "R5KF08 - Вентиляционная решётка с фильтром, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 15 And v < 50 Then
+        If v > 15 And v <= 50 Then
             RichTextBox1.Text = "R5KV12115 - Вентилятор с  решёткой и фильтром, 45/50 м3/час 115В" & vbNewLine & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV15115 - Вентилятор c решёткой и фильтром, 230/270  м3/час, 115В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 270 And v < 580 Then
+        If v > 270 And v <= 580 Then
             RichTextBox1.Text = "R5KV20115 - Вентилятор c решёткой и фильтром, 520/580  м3/час, 115В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 580 And v < 820 Then
+        If v > 580 And v <= 820 Then
             RichTextBox1.Text = "R5KVL20115 - Вентилятор c решёткой и фильтром, 730/820  м3/час, 115В" & vbNewLine & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -258,11 +262,11 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 50 Then
+        If v > 0 And v <= 50 Then
             RichTextBox1.Text = "R5KV12048 - Вентилятор с  решёткой и фильтром, 45/50 м3/ч, 48В" & vbNewLine & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV15048 - Вентилятор c решёткой и фильтром, 230/270  м3/ч, 48В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -274,15 +278,15 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 15 Then
+        If v > 0 And v <= 15 Then
             RichTextBox1.Text = "R5KV08024 - Вентилятор c решёткой и фильтром, 12/15  м3/ч, 24В" & vbNewLine & "R5KF08 - Вентиляционная решётка с фильтром, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 15 And v < 50 Then
+        If v > 15 And v <= 50 Then
             RichTextBox1.Text = "R5KV12024 - Вентилятор c решёткой и фильтром, 45/50  м3/ч, 24В" & vbNewLine & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV15024 - Вентилятор c решёткой и фильтром, 230/270  м3/ч, 24В" & vbNewLine & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -297,23 +301,23 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 12 Then
+        If v > 0 And v <= 12 Then
             RichTextBox1.Text = "R5KV082301 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 230В" & vbNewLine & "R5KF081 - Вентиляционная решётка ЭМС, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 12 And v < 45 Then
+        If v > 12 And v <= 45 Then
             RichTextBox1.Text = "R5KV122301 - Вентилятор с решёткой и фильтром ЭМС, 45/50  м3/ч, 230В" & vbNewLine & "R5KF121 - Вентиляционная решётка ЭМС, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 45 And v < 230 Then
+        If v > 45 And v <= 230 Then
             RichTextBox1.Text = "R5KV152301 - Вентилятор с решёткой и фильтром ЭМС, 230/270  м3/ч, 230В" & vbNewLine & "R5KF151 - Вентиляционная решётка ЭМС, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 230 And v < 520 Then
+        If v > 230 And v <= 520 Then
             RichTextBox1.Text = "R5KV202301 - Вентилятор с решёткой и фильтром ЭМС, 520/580  м3/ч, 230В" & vbNewLine & "R5KF201 - Вентиляционная решётка ЭМС, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 520 And v < 710 Then
+        If v > 520 And v <= 710 Then
             RichTextBox1.Text = "R5KVL202301 - Вентилятор с решёткой и фильтром ЭМС, 710/800  м3/ч, 230В" & vbNewLine & "R5KF201 - Вентиляционная решётка ЭМС, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -328,23 +332,23 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 15 Then
+        If v > 0 And v <= 15 Then
             RichTextBox1.Text = "R5KV081151 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 115В" & vbNewLine & "R5KF081 - Вентиляционная решётка ЭМС, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 15 And v < 50 Then
+        If v > 15 And v <= 50 Then
             RichTextBox1.Text = "R5KV121151 - Вентилятор с решёткой и фильтром ЭМС, 45/50 м3/ч, 115В" & vbNewLine & "R5KF121 - Вентиляционная решётка ЭМС, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV151151 - Вентилятор с решёткой и фильтром ЭМС, 230/270  м3/ч, 115В" & vbNewLine & "R5KF151 - Вентиляционная решётка ЭМС, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 270 And v < 580 Then
+        If v > 270 And v <= 580 Then
             RichTextBox1.Text = "R5KV201151 - Вентилятор с решёткой и фильтром ЭМС, 520/580  м3/ч, 115В" & vbNewLine & "R5KF201 - Вентиляционная решётка ЭМС, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 580 And v < 820 Then
+        If v > 580 And v <= 820 Then
             RichTextBox1.Text = "R5KVL201151 - Вентилятор с решёткой и фильтром ЭМС, 730/820  м3/ч, 115В" & vbNewLine & "R5KF201 - Вентиляционная решётка ЭМС, 325 x 325 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -359,11 +363,11 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 50 Then
+        If v > 0 And v <= 50 Then
             RichTextBox1.Text = "R5KV120481 - Вентилятор с решёткой и фильтром ЭМС, 45/50 м3/ч, 48В" & vbNewLine & "R5KF121 - Вентиляционная решётка ЭМС, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV150481 - Вентилятор с решёткой и фильтром ЭМС, 230/270  м3/ч, 48В" & vbNewLine & "R5KF151 - Вентиляционная решётка ЭМС, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
         If v > 270 Then MsgBox("Вне диапазона для постоянного напряжения")
@@ -376,15 +380,15 @@ Public Class Form3
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
-        If v > 0 And v < 15 Then
+        If v > 0 And v <= 15 Then
             RichTextBox1.Text = "R5KV080241 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 24В" & vbNewLine & "R5KF081 - Вентиляционная решётка ЭМС, 106,5 x 106,5 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 15 And v < 50 Then
+        If v > 15 And v <= 50 Then
             RichTextBox1.Text = "R5KV120241 - Вентилятор с решёткой и фильтром ЭМС, 45/50  м3/ч, 24В" & vbNewLine & "R5KF121 - Вентиляционная решётка ЭМС, 150 x 150 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
-        If v > 50 And v < 270 Then
+        If v > 50 And v <= 270 Then
             RichTextBox1.Text = "R5KV150241 - Вентилятор с решёткой и фильтром ЭМС, 230/270  м3/ч, 24В" & vbNewLine & "R5KF151 - Вентиляционная решётка ЭМС, 250 x 250 мм" & vbNewLine & "R5THV2 - Термостат, NO контакт, диапазон температур: 0-60 °C"
         End If
 
@@ -439,6 +443,8 @@ Public Class Form3
             Sheet.Range("a6").Value = Form1.oboryd
 
             App.visible = False
+            ' The save dialog has already asked about overwriting, so Excel must not ask again.
+            App.DisplayAlerts = False
             Book.SaveAs(temp)
             App.Quit()
 
@@ -448,7 +454,7 @@ Public Class Form3
 
 
         Catch ex As Exception
-
+            MsgBox("Ошибка экспорта: " & ex.Message)
         End Try
     End Sub
 End Class

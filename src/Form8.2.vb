@@ -79,15 +79,16 @@ Partial Public Class Form8
 
 
     Private Sub CheckBox7_CheckedChanged_1(sender As Object, e As EventArgs) Handles CheckBox7.CheckedChanged
-        ' V is recomputed before any test below, so the limits use the current inputs.
+        ' V is recomputed before any test below, so the limits use the current inputs. Without a
+        ' positive dT it keeps the 0 that RAC4ET gave it.
         DobavitbListOt4eta()
-        VventC4utatb()
+        If dT > 0 Then VventC4utatb()
         ' Insert at 4 puts the fan tab directly after the solution tab. Fans and the air
         ' conditioner lock each other out through CheckBox6.Enabled.
         If CheckBox7.Checked = True And V <= 1500 Then CheckBox6.Enabled = False : PictureBox28.Visible = True : PictureBox28.BringToFront() : TabControl1.TabPages.Insert(4, TabPage7)
         ' Above 1500 no fan is offered. Unchecking re-enters this handler with Checked False, and
         ' that pass runs the clean-up on the next line.
-        If V > 1500 Then MsgBox("Для данной мощности тепловыделения оборудования решение отсутствует, обратитесь в отдел техподдержки VELVELIO") : CheckBox7.Checked = False
+        If CheckBox7.Checked = True And V > 1500 Then MsgBox("Для данной мощности тепловыделения оборудования решение отсутствует, обратитесь в отдел техподдержки VELVELIO") : CheckBox7.Checked = False
         If CheckBox7.Checked = False Then CheckBox6.Enabled = True : PictureBox28.Visible = False : TabControl1.TabPages.Remove(TabPage7)
     End Sub
 

@@ -38,6 +38,8 @@ Partial Public Class Form8
                 sheet.Range("b34").Value = Label49.Text
                 sheet.Range("b54").Value = oboryd
                 o.visible = False
+                ' The save dialog has already asked about overwriting, so Excel must not ask again.
+                o.DisplayAlerts = False
                 book.SaveAs(path)
                 o.Quit()
                 sheet = vbNull
@@ -45,6 +47,7 @@ Partial Public Class Form8
                 o = vbNull
             End If
         Catch ex As Exception
+            MsgBox("Ошибка экспорта: " & ex.Message)
         End Try
     End Sub
     Private Sub PictureBox31_Click(sender As Object, e As EventArgs) Handles PictureBox31.Click
@@ -93,7 +96,7 @@ Partial Public Class Form8
                 o = vbNull
             End If
         Catch ex As Exception
-
+            MsgBox("Ошибка экспорта: " & ex.Message)
         End Try
     End Sub
 
@@ -126,6 +129,7 @@ Partial Public Class Form8
                 r = vbNull
             End If
         Catch ex As Exception
+            MsgBox("Ошибка экспорта: " & ex.Message)
         End Try
     End Sub
 

@@ -7,6 +7,8 @@
 <System.Runtime.InteropServices.ProgId("Excel.Application")>
 Friend Class ExcelApplication
     Public Visible As Boolean
+    ' Nothing here ever asks the user, so this is only kept.
+    Public DisplayAlerts As Boolean = True
     Public ReadOnly Workbooks As New ExcelWorkbooks
 
     ' Nothing runs outside the program, so there is nothing to end.

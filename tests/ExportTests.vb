@@ -70,6 +70,26 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub ExportsSayWhenTheTemplateIsMissing()
+        Dim w = ReportTab()
+        Forms.Form1.TextBox7.Text = "300"
+        Forms.Form1.Button2.PerformClick()
+        Dim templates = {"Report.xls", "Report.doc"}
+        For Each template In templates
+            IO.File.Move(IO.Path.Combine(Application.StartupPath, template), IO.Path.Combine(Folder, template))
+        Next
+        Try
+            For Each export As Action In {Sub() w.ExcelToolStripMenuItem.PerformClick(), Sub() w.PdfToolStripMenuItem.PerformClick(), Sub() w.WordToolStripMenuItem.PerformClick(), Sub() Forms.Form3.Button1.PerformClick()}
+                Assert.StartsWith("Ошибка экспорта", Assert.Single(Answering(export, IO.Path.Combine(Folder, "missing"))))
+            Next
+        Finally
+            For Each template In templates
+                IO.File.Move(IO.Path.Combine(Folder, template), IO.Path.Combine(Application.StartupPath, template))
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FanConfiguratorExportsItsRecommendation()
         Forms.Form1.Show()
         Forms.Form1.TextBox7.Text = "300"

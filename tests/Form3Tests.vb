@@ -15,7 +15,8 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub OnShowRecommendsTheFanForTheHeatPower()
-        Dim form = ShowForm3("300")
+        ' 968 * 3.1 / 15 = 200, the top of the 200/220 fan's band
+        Dim form = ShowForm3("968")
         Assert.True(form.Visible)
         Assert.StartsWith("R5KVL15230", form.RichTextBox1.Text)
         Assert.Contains("R5KF15", form.RichTextBox1.Text)
@@ -24,12 +25,12 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ChangeRecomputesFromTheChosenFactors()
-        Dim form = ShowForm3("300")
+        Dim form = ShowForm3("600")
         form.ComboBox1.Text = "сверху"
         form.ComboBox2.Text = "750–1000"
         form.ComboBox4.Text = "5"
         form.Button3.PerformClick()
-        ' 300 * 3.5 / 5 = 210: the ceiling filter fan
+        ' 600 * 3.5 / 5 = 420, the top of the ceiling filter fan's band
         Assert.StartsWith("R5KTEV230", form.RichTextBox1.Text)
         Assert.True(form.PictureBox1.Visible)
         Assert.False(form.PictureBox2.Visible)
@@ -43,6 +44,13 @@ Public Class Form3Tests
         Assert.Equal({"Для потолочных вентиляторов не предусмотрено использование постоянного напряжения"}, Answering(Sub() form.Button3.PerformClick()))
         form.ComboBox3.Text = "ЭМС"
         Assert.Equal({"Для потолочных вентиляторов не предусмотрено ЭМС исполнение"}, Answering(Sub() form.Button3.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub ChangeAsksForInputsItCannotUse()
+        Dim form = ShowForm3("300")
+        form.ComboBox4.Text = "0"
+        Assert.Equal({"Пожалуйста заполните все необходимые параметры"}, Answering(Sub() form.Button3.PerformClick()))
     End Sub
 
     <Fact>

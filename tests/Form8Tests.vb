@@ -125,6 +125,10 @@ Public Class Form8Tests
         Assert.StartsWith(vbNewLine & "R5KV15230", Report(Fans(Wizard(ambientMax:=10, insideMax:=41, power:="2010"))))
         ' 750–1000 m raises 330 W from 205 to 231 m3/h
         Assert.Contains("R5KV20230", Report(Fans(Wizard(power:="330", altitude:=4))))
+        ' 2000 W over 5 K: V = 1240 m3/h takes two 710/800 EMC fans
+        Dim emc = Fans(Wizard(power:="2000"))
+        emc.ComboBox10.Text = "ЭМС"
+        Assert.Contains("2шт. R5KVL202301", Report(emc))
     End Sub
 
     <Fact>
