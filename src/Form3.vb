@@ -114,28 +114,28 @@ Public Class Form3
 
         ' Required airflow in m3/h is the heat load times the altitude factor, divided by the
         ' allowed temperature rise. For example, 500 with "250–500" (f = 3.3) and a rise of 20
-        ' gives 82.5. CInt rounds half to even, so v = 82, and MOE1 then picks the 200/220 fan.
-        ' The MOE routines read v, so it must be set before the dispatch below.
+        ' gives 82.5. CInt rounds half to even, so v = 82, and ViborArtVentSboku230 then picks the 200/220 fan.
+        ' The ViborArtVent routines read v, so it must be set before the dispatch below.
         v = CInt(w * f / t)
 
         ' Each combination of listed mounting, design and voltage values reaches at most one
         ' routine or message. Text typed outside the lists matches none of them, and the
         ' recommendation box keeps its previous content.
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then MOE1()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "230 AC" Then MOE7()
+        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then ViborArtVentSboku230()
+        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "230 AC" Then ViborArtVentEMC230()
 
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then MOE2()
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then MOE3()
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then MOE4()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "115 AC" Then MOE8()
+        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then ViborArtVentSverhu230()
+        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then ViborArtVentSverhu115()
+        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then ViborArtVentSboku115()
+        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "115 AC" Then ViborArtVentEMC115()
         If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "48 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
         If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "24 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
 
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "48 DC" Then MOE5()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "48 DC" Then MOE9()
+        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "48 DC" Then ViborArtVentSboku48DC()
+        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "48 DC" Then ViborArtVentEMC48DC()
 
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "24 DC" Then MOE6()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "24 DC" Then MOE10()
+        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "24 DC" Then ViborArtVentSboku24DC()
+        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "24 DC" Then ViborArtVentEMC24DC()
 
         ' This check ignores the voltage, so it covers every supply for top mounting with the EMC
         ' design. None of the lines above handles that combination.
@@ -158,7 +158,7 @@ Public Class Form3
     ''' This covers side mounting, standard design and 230 V AC. The band limits follow the rated
     ''' flows given in the recommendation texts.
     ''' </summary>
-    Private Sub MOE1()
+    Private Sub ViborArtVentSboku230()
         ' Side-mounting routines show PictureBox2 and hide PictureBox1, and the top-mounting
         ' routines do the reverse. Clicking either picture opens Form6.
         PictureBox2.Visible = True
@@ -194,7 +194,7 @@ Public Class Form3
     ''' This covers top mounting, standard design and 230 V AC. The 1500 m3/h fan is listed with two
     ''' filter grilles, and above 1500 only a message is shown.
     ''' </summary>
-    Private Sub MOE2()
+    Private Sub ViborArtVentSverhu230()
         PictureBox2.Visible = False
         PictureBox1.Visible = True
         If v > 0 And v <= 420 Then
@@ -212,7 +212,7 @@ Public Class Form3
     ''' <summary>
     ''' For top mounting at 115 V AC there is one fan, which covers up to 460.
     ''' </summary>
-    Private Sub MOE3()
+    Private Sub ViborArtVentSverhu115()
         PictureBox2.Visible = False
         PictureBox1.Visible = True
         If v > 0 And v <= 460 Then
@@ -224,10 +224,10 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' This covers side mounting, standard design and 115 V AC. Its band limits differ from MOE1's
+    ''' This covers side mounting, standard design and 115 V AC. Its band limits differ from ViborArtVentSboku230's
     ''' because the 115 V fans have their own ratings.
     ''' </summary>
-    Private Sub MOE4()
+    Private Sub ViborArtVentSboku115()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -258,7 +258,7 @@ Public Class Form3
     ''' The DC routines stop at 270 and use their own out-of-range message. The 48 V routine has no
     ''' 12/15 fan, so its first band starts at the 45/50 fan.
     ''' </summary>
-    Private Sub MOE5()
+    Private Sub ViborArtVentSboku48DC()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -274,7 +274,7 @@ Public Class Form3
 
     End Sub
 
-    Private Sub MOE6()
+    Private Sub ViborArtVentSboku24DC()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -294,10 +294,10 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' This is the EMC counterpart of MOE1, but it has no 200/220 band; the whole range from 45 to
+    ''' This is the EMC counterpart of ViborArtVentSboku230, but it has no 200/220 band; the whole range from 45 to
     ''' 230 goes to the 230/270 EMC fan.
     ''' </summary>
-    Private Sub MOE7()
+    Private Sub ViborArtVentEMC230()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -326,9 +326,9 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' This is the EMC counterpart of MOE4, with the same band limits.
+    ''' This is the EMC counterpart of ViborArtVentSboku115, with the same band limits.
     ''' </summary>
-    Private Sub MOE8()
+    Private Sub ViborArtVentEMC115()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -357,9 +357,9 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' This is the EMC counterpart of MOE5, with the same band limits.
+    ''' This is the EMC counterpart of ViborArtVentSboku48DC, with the same band limits.
     ''' </summary>
-    Private Sub MOE9()
+    Private Sub ViborArtVentEMC48DC()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 
@@ -374,9 +374,9 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' This is the EMC counterpart of MOE6, with the same band limits.
+    ''' This is the EMC counterpart of ViborArtVentSboku24DC, with the same band limits.
     ''' </summary>
-    Private Sub MOE10()
+    Private Sub ViborArtVentEMC24DC()
         PictureBox2.Visible = True
         PictureBox1.Visible = False
 

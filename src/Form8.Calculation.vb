@@ -270,9 +270,9 @@ Partial Public Class Form8
 
         ' Each line requires exactly one heater type to be checked, so at most one group and one
         ' article routine run.
-        If RadioButton7.Checked = True And RadioButton5.Checked = False And RadioButton6.Checked = False Then GroupBox20.Visible = True : GroupBox19.Visible = False : GroupBox10.Visible = False : MOE24()
-        If RadioButton7.Checked = False And RadioButton5.Checked = True And RadioButton6.Checked = False Then GroupBox20.Visible = False : GroupBox19.Visible = True : GroupBox10.Visible = False : MOE26()
-        If RadioButton7.Checked = False And RadioButton5.Checked = False And RadioButton6.Checked = True Then GroupBox20.Visible = False : GroupBox19.Visible = False : GroupBox10.Visible = True : MOE25()
+        If RadioButton7.Checked = True And RadioButton5.Checked = False And RadioButton6.Checked = False Then GroupBox20.Visible = True : GroupBox19.Visible = False : GroupBox10.Visible = False : ViborArtPe4Klemmnoi()
+        If RadioButton7.Checked = False And RadioButton5.Checked = True And RadioButton6.Checked = False Then GroupBox20.Visible = False : GroupBox19.Visible = True : GroupBox10.Visible = False : ViborArtPe4sVent()
+        If RadioButton7.Checked = False And RadioButton5.Checked = False And RadioButton6.Checked = True Then GroupBox20.Visible = False : GroupBox19.Visible = False : GroupBox10.Visible = True : ViborArtPe4Kompaktnoi()
 
 
         ViborKartinkiPe4i()
@@ -285,16 +285,16 @@ Partial Public Class Form8
             VventC4utatb()
 
             ' Combinations that no line matches leave the article unchanged.
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "230 AC" Then MOE1()
-            If ComboBox9.Text = "Сверху" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "230 AC" Then MOE2()
-            If ComboBox9.Text = "Сверху" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "115 AC" Then MOE3()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "115 AC" Then MOE4()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "48 DC" Then MOE5()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "24 DC" Then MOE6()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "230 AC" Then MOE7()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "115 AC" Then MOE8()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "48 DC" Then MOE9()
-            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "24 DC" Then MOE10()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "230 AC" Then ViborArtVentSboku230()
+            If ComboBox9.Text = "Сверху" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "230 AC" Then ViborArtVentSverhu230()
+            If ComboBox9.Text = "Сверху" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "115 AC" Then ViborArtVentSverhu115()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "115 AC" Then ViborArtVentSboku115()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "48 DC" Then ViborArtVentSboku48DC()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "Стандартное" And ComboBox11.Text = "24 DC" Then ViborArtVentSboku24DC()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "230 AC" Then ViborArtVentEMC230()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "115 AC" Then ViborArtVentEMC115()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "48 DC" Then ViborArtVentEMC48DC()
+            If ComboBox9.Text = "Сбоку" And ComboBox10.Text = "ЭМС" And ComboBox11.Text = "24 DC" Then ViborArtVentEMC24DC()
         Catch ex As Exception
             MsgBox("Пожалуйста заполните все необходимые параметры")
         End Try
@@ -329,14 +329,14 @@ Partial Public Class Form8
         Try
             PkondC4utatb()
 
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Однофазный" Then MOE11()
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Двухфазный" Then MOE12()
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Трехфазный" Then MOE13()
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Однофазный" Then MOE14()
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Двухфазный" Then MOE15()
-            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Трехфазный" Then MOE16()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Однофазный" Then ViborArtKondNavesnoi1faza()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Двухфазный" Then ViborArtKondNavesnoi2fazy()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Навесной" And ComboBox14.Text = "Трехфазный" Then ViborArtKondNavesnoi3fazy()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Однофазный" Then ViborArtKondPotolo4nyi1faza()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Двухфазный" Then ViborArtKondPotolo4nyi2fazy()
+            If ComboBox3.Text = "IP34 (indoor)" And ComboBox13.Text = "Потолочный" And ComboBox14.Text = "Трехфазный" Then ViborArtKondPotolo4nyi3fazy()
             ' For IP56, the mounting and phase choices are not used.
-            If ComboBox3.Text = "IP56 (outdoor)" Then MOE161()
+            If ComboBox3.Text = "IP56 (outdoor)" Then ViborArtKondYlu4()
 
         Catch ex As Exception
             MsgBox("Пожалуйста заполните все необходимые параметры")
@@ -348,11 +348,11 @@ Partial Public Class Form8
         ' Cleared on every call. Entries added in this routine are prefixed with a line break, so
         ' the text starts with an empty line when nothing was added before.
         ArtKondAkc = ""
-        If ComboBox13.Text = "Навесной" And CheckBox11.Checked = True Then MOE17()
-        If ComboBox13.Text = "Навесной" And CheckBox14.Checked = True Then MOE18()
+        If ComboBox13.Text = "Навесной" And CheckBox11.Checked = True Then ViborArtFiltraAlNavesnoi()
+        If ComboBox13.Text = "Навесной" And CheckBox14.Checked = True Then ViborArtFiltraPUNavesnoi()
 
-        If ComboBox13.Text = "Потолочный" And CheckBox11.Checked = True Then MOE19()
-        If ComboBox13.Text = "Потолочный" And CheckBox14.Checked = True Then MOE20()
+        If ComboBox13.Text = "Потолочный" And CheckBox11.Checked = True Then ViborArtFiltraAlPotolo4nyi()
+        If ComboBox13.Text = "Потолочный" And CheckBox14.Checked = True Then ViborArtFiltraPUPotolo4nyi()
 
         ' The deflector is chosen by Pc bands: up to 800, up to 2000, and up to 4000. Above 4000,
         ' none is added.
@@ -360,7 +360,7 @@ Partial Public Class Form8
         If CheckBox10.Checked = True And Pc <= 2000 And Pc > 800 Then ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMDI2 - Дефлектор воздушного потока для кондиционеров мощностью 1000-1500-2000 Вт"
         If CheckBox10.Checked = True And Pc <= 4000 And Pc > 2000 Then ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMDI3 - Дефлектор воздушного потока для кондиционеров мощностью 3000-4000 Вт"
         If CheckBox12.Checked = True Then ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMCR - Усиленные дверные петли для кондиционеров мощностью 3000-4000 Вт, 1 упаковка - 4шт."
-        If CheckBox13.Checked = True Then MOE21()
+        If CheckBox13.Checked = True Then ViborArtRamy()
 
     End Sub
 

@@ -36,9 +36,9 @@ Partial Public Class Form8
         End If
         ' "не требуется" is a real list entry, so it is excluded together with the empty text.
         If ComboBox16.Text <> "" And ComboBox16.Text <> "не требуется" And CheckBox7.Checked = True Then
-            ' MOE22 and MOE27 both write ArtTermV. Each call has to be followed right away by its
+            ' ViborArtTermostataVent and ViborArtTermostataPe4i both write ArtTermV. Each call has to be followed right away by its
             ' own append, or one thermostat line would show the other's text.
-            MOE22()
+            ViborArtTermostataVent()
             Ot4et = Ot4et & vbNewLine & ArtTermV
         End If
 
@@ -47,16 +47,16 @@ Partial Public Class Form8
             Ot4et = Ot4et & vbNewLine & ArtPe4
         End If
         If ComboBox6.Text <> "" And ComboBox6.Text <> "не требуется" And CheckBox4.Checked = True Then
-            MOE27()
+            ViborArtTermostataPe4i()
             Ot4et = Ot4et & vbNewLine & ArtTermV
         End If
         If ComboBox7.Text <> "" And ComboBox7.Text <> "не требуется" And CheckBox4.Checked = True Then
-            MOE28()
+            ViborArtGiro()
             Ot4et = Ot4et & vbNewLine & ArtGiro
         End If
         ' Only these two ComboBox8 entries lead to an insulation part.
         If (ComboBox8.Text = "Утеплитель" Or ComboBox8.Text = "Утеплитель и алюминиевая лента") And CheckBox4.Checked = True Then
-            MOE29()
+            ViborArtTeplit()
             Ot4et = Ot4et & vbNewLine & ArtTeplit
         End If
         ' This note is appended whatever else is selected, so it can sit under equipment lines.
@@ -81,7 +81,7 @@ Partial Public Class Form8
         Label49.Text = "7) Высота установки над уровнем моря " & ComboBox5.Text & " м"
     End Sub
 
-    Private Sub MOE1()
+    Private Sub ViborArtVentSboku230()
 
 
         ' The ranges are half-open (lower, upper] and meet end to end from 0 to 1420. A V of zero
@@ -114,7 +114,7 @@ Partial Public Class Form8
         End If
 
     End Sub
-    Private Sub MOE2()
+    Private Sub ViborArtVentSverhu230()
 
 
         ' There are only two ceiling-fan sizes. Above 420 m³/h, one 1500 m³/h fan is paired with
@@ -128,7 +128,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона")
         End If
     End Sub
-    Private Sub MOE3()
+    Private Sub ViborArtVentSverhu115()
 
 
         If V > 0 And V <= 420 Then ArtVent = "R5KTEV115 - Потолочный фильтрующий вентилятор, 420/460 м3/час, 115 В" &
@@ -140,7 +140,7 @@ Partial Public Class Form8
         End If
 
     End Sub
-    Private Sub MOE4()
+    Private Sub ViborArtVentSboku115()
 
 
         If V > 0 And V <= 12 Then ArtVent = "R5KV08115 - Вентилятор c решёткой и фильтром, 12/15  м3/час, 115В" &
@@ -151,7 +151,7 @@ Partial Public Class Form8
             Chr(13) & Chr(10) & "R5KF15 - Вентиляционная решётка с фильтром, 250 x 250 мм"
         If V > 230 And V <= 520 Then ArtVent = "R5KV20115 - Вентилятор c решёткой и фильтром, 520/580  м3/час, 115В" &
             Chr(13) & Chr(10) & "R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм"
-        ' This matches MOE1, but the larger single fan is rated 730 m³/h. That gives doubled
+        ' This matches ViborArtVentSboku230, but the larger single fan is rated 730 m³/h. That gives doubled
         ' limits of 2 × 520 = 1040 and 2 × 730 = 1460.
         If V > 730 And V <= 1040 Then ArtVent = "2шт. R5KV20115 - Вентилятор c решёткой и фильтром, 520/580  м3/час, 115В" &
             Chr(13) & Chr(10) & "2шт. R5KF20 - Вентиляционная решётка с фильтром, 325 x 325 мм"
@@ -164,7 +164,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона")
         End If
     End Sub
-    Private Sub MOE5()
+    Private Sub ViborArtVentSboku48DC()
 
         If V > 0 And V <= 45 Then ArtVent = "R5KV12048 - Вентилятор с  решёткой и фильтром, 45/50 м3/ч, 48В" &
             Chr(13) & Chr(10) & "R5KF12 - Вентиляционная решётка с фильтром, 150 x 150 мм"
@@ -179,7 +179,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона для постоянного напряжения")
         End If
     End Sub
-    Private Sub MOE6()
+    Private Sub ViborArtVentSboku24DC()
 
         If V > 0 And V <= 12 Then ArtVent = "R5KV08024 - Вентилятор c решёткой и фильтром, 12/15  м3/ч, 24В" &
             Chr(13) & Chr(10) & "R5KF08 - Вентиляционная решётка с фильтром, 106,5 x 106,5 мм"
@@ -195,7 +195,7 @@ Partial Public Class Form8
         End If
 
     End Sub
-    Private Sub MOE7()
+    Private Sub ViborArtVentEMC230()
 
 
         If V > 0 And V <= 12 Then ArtVent = "R5KV082301 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 230В" &
@@ -217,7 +217,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона")
         End If
     End Sub
-    Private Sub MOE8()
+    Private Sub ViborArtVentEMC115()
 
 
         If V > 0 And V <= 12 Then ArtVent = "R5KV081151 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 115В" &
@@ -239,7 +239,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона")
         End If
     End Sub
-    Private Sub MOE9()
+    Private Sub ViborArtVentEMC48DC()
         If V > 0 And V <= 45 Then ArtVent = "R5KV120481 - Вентилятор с решёткой и фильтром ЭМС, 45/50 м3/ч, 48В" &
             Chr(13) & Chr(10) & "R5KF121 - Вентиляционная решётка ЭМС, 150 x 150 мм"
         If V > 45 And V <= 230 Then ArtVent = "R5KV150481 - Вентилятор с решёткой и фильтром ЭМС, 230/270  м3/ч, 48В" &
@@ -251,7 +251,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона для постоянного напряжения")
         End If
     End Sub
-    Private Sub MOE10()
+    Private Sub ViborArtVentEMC24DC()
         If V > 0 And V <= 12 Then ArtVent = "R5KV080241 - Вентилятор с решёткой и фильтром ЭМС, 12/15  м3/ч, 24В" &
             Chr(13) & Chr(10) & "R5KF081 - Вентиляционная решётка ЭМС, 106,5 x 106,5 мм"
         If V > 12 And V <= 45 Then ArtVent = "R5KV120241 - Вентилятор с решёткой и фильтром ЭМС, 45/50  м3/ч, 24В" &
@@ -265,7 +265,7 @@ Partial Public Class Form8
             MsgBox("Вне диапазона для постоянного напряжения")
         End If
     End Sub
-    Private Sub MOE11()
+    Private Sub ViborArtKondNavesnoi1faza()
         ' Each band sets the part line, the supply voltage shown in TextBox6 and the dimensions
         ' shown in TextBox7. Pc of zero or below matches nothing and leaves all three as they
         ' were.
@@ -307,7 +307,7 @@ Partial Public Class Form8
             TextBox7.Text = ""
         End If
     End Sub
-    Private Sub MOE12()
+    Private Sub ViborArtKondNavesnoi2fazy()
         If Pc > 0 And Pc <= 300 Then
             ArtKond = "R5KLM03042LT - Навесной кондиционер 300 Вт, 400В (2 фазы)"
             TextBox6.Text = "~400"
@@ -344,7 +344,7 @@ Partial Public Class Form8
             TextBox7.Text = ""
         End If
     End Sub
-    Private Sub MOE13()
+    Private Sub ViborArtKondNavesnoi3fazy()
         ' The three-phase wall units start at 1500 W, so every load up to 1500 W gets the 1500 W
         ' model. The upper limit is 4000 W instead of 2000 W.
         If Pc > 0 And Pc <= 1500 Then
@@ -378,7 +378,7 @@ Partial Public Class Form8
     ''' <summary>
     ''' The ceiling units start at 1000 W, so any smaller load gets the 1000 W model.
     ''' </summary>
-    Private Sub MOE14()
+    Private Sub ViborArtKondPotolo4nyi1faza()
         If Pc > 0 And Pc <= 1000 Then
             ArtKond = "R5KLM10021RT - Потолочный кондиционер 1000 Вт, 230В (1 фаза)"
             TextBox6.Text = "~230"
@@ -401,7 +401,7 @@ Partial Public Class Form8
             TextBox7.Text = ""
         End If
     End Sub
-    Private Sub MOE15()
+    Private Sub ViborArtKondPotolo4nyi2fazy()
         If Pc > 0 And Pc <= 1000 Then
             ArtKond = "R5KLM10042RT - Потолочный кондиционер 1000 Вт, 400В (2 фазы)"
             TextBox6.Text = "~400"
@@ -424,8 +424,8 @@ Partial Public Class Form8
             TextBox7.Text = ""
         End If
     End Sub
-    Private Sub MOE16()
-        ' Same three-phase bands as MOE13, with ceiling units. TextBox6 shows "~400/440" for every
+    Private Sub ViborArtKondPotolo4nyi3fazy()
+        ' Same three-phase bands as ViborArtKondNavesnoi3fazy, with ceiling units. TextBox6 shows "~400/440" for every
         ' band, whatever the part line says.
         If Pc > 0 And Pc <= 1500 Then
             ArtKond = "R5KLM15043RT - Потолочный кондиционер 1500 Вт, 400/440В (3 фазы)"
@@ -456,7 +456,7 @@ Partial Public Class Form8
         End If
 
     End Sub
-    Private Sub MOE161()
+    Private Sub ViborArtKondYlu4()
         ' Unlike the other air-conditioner routines, this one sets neither TextBox6 nor TextBox7.
         ' It also has no branch above 2000 W, so there ArtKond stays unchanged and no message is
         ' shown.
@@ -470,7 +470,7 @@ Partial Public Class Form8
             ArtKond = "R5KLM20021LO - Навесной кондиционер уличного исполнения 2000 Вт, 230В (1 фаза)"
         End If
     End Sub
-    Private Sub MOE17()
+    Private Sub ViborArtFiltraAlNavesnoi()
         Try
             If Pc <= 800 And ComboBox14.Text = "Однофазный" Then
                 ' This appends to ArtKondAkc and never resets it, so the caller has to clear it
@@ -491,14 +491,14 @@ Partial Public Class Form8
             End If
         Catch ex As Exception
             ' Any exception clears all of ArtKondAkc, including lines added by earlier calls such
-            ' as MOE17 before MOE18.
+            ' as ViborArtFiltraAlNavesnoi before ViborArtFiltraPUNavesnoi.
             MsgBox("Для выбранной модели отсутствует решетка")
             ArtKondAkc = ""
         End Try
     End Sub
-    Private Sub MOE18()
+    Private Sub ViborArtFiltraPUNavesnoi()
         Try
-            ' Same layout as MOE17, with polyurethane filters instead of aluminium ones. This also
+            ' Same layout as ViborArtFiltraAlNavesnoi, with polyurethane filters instead of aluminium ones. This also
             ' appends, so calling both adds two filter lines.
             If Pc <= 800 And ComboBox14.Text = "Однофазный" Then
                 ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMFP1 - Полиуретановый фильтр для навесных кондиционеров 300-500-800 Вт, 230В"

@@ -1,8 +1,8 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-#Region "МОЭ"
-    Private Sub MOE19()
+#Region "Выбор артикулов"
+    Private Sub ViborArtFiltraAlPotolo4nyi()
         Try
             If Pc <= 2000 Then
                 ' This appends rather than replaces, so ArtKondAkc must be reset before a new
@@ -21,7 +21,7 @@ Partial Public Class Form8
         End Try
     End Sub
 
-    Private Sub MOE20()
+    Private Sub ViborArtFiltraPUPotolo4nyi()
         Try
             If Pc <= 2000 Then
                 ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMFP5 - Полиуретановый фильтр для потолочных кондиционеров 1000-1500-2000 Вт"
@@ -37,7 +37,7 @@ Partial Public Class Form8
         End Try
     End Sub
 
-    Private Sub MOE21()
+    Private Sub ViborArtRamy()
         ' Up to 300 W one frame covers every phase, including a Pc of zero or below.
         If Pc <= 300 Then
             ArtKondAkc = ArtKondAkc & vbNewLine & "R5KLMCSI1 -  Рама для встраивания навесного кондиционера мощностью 300 Вт 230/400 В"
@@ -71,7 +71,7 @@ Partial Public Class Form8
         End If
     End Sub
 
-    Private Sub MOE22()
+    Private Sub ViborArtTermostataVent()
         ' Matches the exact item text. Text not in this list leaves ArtTermV unchanged, and "не
         ' требуется" clears it.
         If ComboBox16.Text = "Стандартный NC – для обогрева" Then
@@ -108,7 +108,7 @@ Partial Public Class Form8
         End If
     End Sub
 
-    Private Sub MOE24()
+    Private Sub ViborArtPe4Klemmnoi()
         ' Any Ph1 up to 25, including zero or negative, gets the 25 W heater.
         If RadioButton7.Checked = True And Ph1 <= 25 Then
             ArtPe4 = "R5SHT025 - Обогреватель с клеммной колодкой,  P=25W"
@@ -140,7 +140,7 @@ Partial Public Class Form8
         End If
     End Sub
 
-    Private Sub MOE25()
+    Private Sub ViborArtPe4Kompaktnoi()
         ' ComboBox4 is locked by default and unlocked only for 76-600 W, where voltage variants
         ' exist.
         ComboBox4.Enabled = False
@@ -238,7 +238,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub MOE26()
+    Private Sub ViborArtPe4sVent()
         ' The voltage choice is hidden by default and shown only up to 1000 W.
         ComboBox12.Enabled = False
         ComboBox12.Visible = False
@@ -332,8 +332,8 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub MOE27()
-        ' This is the same table as MOE22, read from ComboBox6 instead of ComboBox16.
+    Private Sub ViborArtTermostataPe4i()
+        ' This is the same table as ViborArtTermostataVent, read from ComboBox6 instead of ComboBox16.
         If ComboBox6.Text = "Стандартный NC – для обогрева" Then
             ArtTermV = "R5THR2 - Термостат, NC контакт, диапазон температур: 0-60 °C"
 
@@ -369,7 +369,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub MOE28()
+    Private Sub ViborArtGiro()
         ' Any text other than these two items leaves ArtGiro unchanged.
         If ComboBox7.Text = "Стандартный NO/NC" Then
             ArtGiro = "R5MUH01 - Механический гигростат, диапазон: 10-90% RH"
@@ -381,7 +381,7 @@ Partial Public Class Form8
         End If
     End Sub
 
-    Private Sub MOE29()
+    Private Sub ViborArtTeplit()
         ' There is no clearing branch, so any other text keeps the previous ArtTeplit. The second
         ' option adds the tape as a separate line.
         If ComboBox8.Text = "Утеплитель" Then
