@@ -3,10 +3,9 @@ Public Class Form3
     Dim t As Integer
     Dim f As Double
     Dim v As Integer
-    Dim a1 As String
-    Dim a2 As String
-    Dim a3 As String
-    Dim a4 As Integer
+    Dim ustanovka As String
+    Dim napryajenie As String
+    Dim visota As String
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
     End Sub
@@ -80,35 +79,34 @@ Public Class Form3
         Try
 
         w = Form1.TextBox7.Text
-        a1 = ComboBox1.Text
-        a2 = ComboBox5.Text
-        a3 = ComboBox2.Text
+        ustanovka = ComboBox1.Text
+        napryajenie = ComboBox5.Text
+        visota = ComboBox2.Text
         ' CInt throws on text that is not a number, and a typed 0 makes the Double quotient
         ' infinite, so CInt below throws OverflowException; the Catch asks for the parameters.
-        a4 = CInt(ComboBox4.Text)
-        t = a4
+        t = CInt(ComboBox4.Text)
 
         ' These strings use an en dash, as the ComboBox2 items do. A value typed with a hyphen
         ' matches none of them, and f keeps the value from the previous calculation or the
         ' VisibleChanged default.
-        If a3 = "0–100" Then
+        If visota = "0–100" Then
             f = 3.1
         End If
 
-        If a3 = "100–250" Then
+        If visota = "100–250" Then
             f = 3.2
         End If
 
 
-        If a3 = "250–500" Then
+        If visota = "250–500" Then
             f = 3.3
         End If
 
-        If a3 = "500–750" Then
+        If visota = "500–750" Then
             f = 3.4
         End If
 
-        If a3 = "750–1000" Then
+        If visota = "750–1000" Then
             f = 3.5
         End If
 
@@ -121,25 +119,25 @@ Public Class Form3
         ' Each combination of listed mounting, design and voltage values reaches at most one
         ' routine or message. Text typed outside the lists matches none of them, and the
         ' recommendation box keeps its previous content.
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then ViborArtVentSboku230()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "230 AC" Then ViborArtVentEMC230()
+        If ustanovka = "сбоку" And ComboBox3.Text = "стандартное" And napryajenie = "230 AC" Then ViborArtVentSboku230()
+        If ustanovka = "сбоку" And ComboBox3.Text = "ЭМС" And napryajenie = "230 AC" Then ViborArtVentEMC230()
 
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "230 AC" Then ViborArtVentSverhu230()
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then ViborArtVentSverhu115()
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "115 AC" Then ViborArtVentSboku115()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "115 AC" Then ViborArtVentEMC115()
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "48 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
-        If a1 = "сверху" And ComboBox3.Text = "стандартное" And a2 = "24 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
+        If ustanovka = "сверху" And ComboBox3.Text = "стандартное" And napryajenie = "230 AC" Then ViborArtVentSverhu230()
+        If ustanovka = "сверху" And ComboBox3.Text = "стандартное" And napryajenie = "115 AC" Then ViborArtVentSverhu115()
+        If ustanovka = "сбоку" And ComboBox3.Text = "стандартное" And napryajenie = "115 AC" Then ViborArtVentSboku115()
+        If ustanovka = "сбоку" And ComboBox3.Text = "ЭМС" And napryajenie = "115 AC" Then ViborArtVentEMC115()
+        If ustanovka = "сверху" And ComboBox3.Text = "стандартное" And napryajenie = "48 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
+        If ustanovka = "сверху" And ComboBox3.Text = "стандартное" And napryajenie = "24 DC" Then MsgBox("Для потолочных вентиляторов не предусмотрено использование постоянного напряжения")
 
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "48 DC" Then ViborArtVentSboku48DC()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "48 DC" Then ViborArtVentEMC48DC()
+        If ustanovka = "сбоку" And ComboBox3.Text = "стандартное" And napryajenie = "48 DC" Then ViborArtVentSboku48DC()
+        If ustanovka = "сбоку" And ComboBox3.Text = "ЭМС" And napryajenie = "48 DC" Then ViborArtVentEMC48DC()
 
-        If a1 = "сбоку" And ComboBox3.Text = "стандартное" And a2 = "24 DC" Then ViborArtVentSboku24DC()
-        If a1 = "сбоку" And ComboBox3.Text = "ЭМС" And a2 = "24 DC" Then ViborArtVentEMC24DC()
+        If ustanovka = "сбоку" And ComboBox3.Text = "стандартное" And napryajenie = "24 DC" Then ViborArtVentSboku24DC()
+        If ustanovka = "сбоку" And ComboBox3.Text = "ЭМС" And napryajenie = "24 DC" Then ViborArtVentEMC24DC()
 
         ' This check ignores the voltage, so it covers every supply for top mounting with the EMC
         ' design. None of the lines above handles that combination.
-        If a1 = "сверху" And ComboBox3.Text = "ЭМС" Then MsgBox("Для потолочных вентиляторов не предусмотрено ЭМС исполнение")
+        If ustanovka = "сверху" And ComboBox3.Text = "ЭМС" Then MsgBox("Для потолочных вентиляторов не предусмотрено ЭМС исполнение")
 
         Catch ex As Exception
             MsgBox("Пожалуйста заполните все необходимые параметры")
