@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.IO.Stream
-
-
-
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
@@ -109,7 +104,7 @@ Partial Public Class Form8
             Dim t As String = dialogsave.FileName
             If t <> "" Then
 
-                Dim w, d, r, p As Object
+                Dim w, d, p As Object
                 w = CreateObject("Word.Application")
                 w.Visible = False
                 ' Report.doc is only opened and then saved under the new name, so the template
@@ -126,7 +121,6 @@ Partial Public Class Form8
 
                 w = vbNull
                 d = vbNull
-                r = vbNull
             End If
         Catch ex As Exception
             MsgBox("Ошибка экспорта: " & ex.Message)
